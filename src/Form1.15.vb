@@ -408,7 +408,7 @@ Partial Public Class Form1
     ''' waits 25 ms. Starting from 1.0 that is 34 steps (1.00, 0.97 … 0.01), about 850 ms in all.
     ''' Floating-point steps stop just above zero rather than at exactly 0.
     ''' </summary>
-    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Dim i As Double
 
         For i = Opacity To 0 Step -0.03
@@ -599,7 +599,7 @@ Partial Public Class Form1
     ''' Opens the partner website. Firefox is used if it exists at its fixed default path. Otherwise
     ''' the address goes to Internet Explorer at its fixed path, and that path is not checked first.
     ''' </summary>
-    Private Sub velveza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles velveza.Click
+    Private Sub velveza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles freedesign.Click
 
         If IO.File.Exists("C:\Program Files\Mozilla Firefox\firefox.exe") = True Then
             Shell("C:\Program Files\Mozilla Firefox\firefox.exe http://www.studio-site.example/")

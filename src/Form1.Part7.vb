@@ -1,0 +1,4 @@
+Partial Public Class Form1
+    Private Sub InitializeComponentPart7()
+    End Sub
+End Class
