@@ -61,6 +61,11 @@ Public Class SchemeTests
             Assert.Contains("Button.TextColor				""255 128 0 255""", scheme)
             Assert.Contains("""name""		""" & window.tb3font3.Text & """", scheme)
             Assert.Contains("""name""		""" & window.tb2font3.Text & """", scheme)
+            Dim settings = scheme.Substring(scheme.IndexOf("BaseSettings")).Split({vbLf & vbTab & "}"}, StringSplitOptions.None)(0)
+            For Each line In settings.Split(ChrW(10)).Skip(2).Select(Function(l) l.TrimEnd(ChrW(13)))
+                If line = "" OrElse line.Contains("//") Then Continue For
+                Assert.Matches("^\t\t\S+\s+(\d+|""(\d+ \d+ \d+ \d+|[A-Za-z]+|\d\.\d+|\d+)""|(?<=Icon\s+)"""")$", line)
+            Next
             Assert.Equal(scheme.Count(Function(c) c = "{"c), scheme.Count(Function(c) c = "}"c))
             Assert.EndsWith("}", scheme.TrimEnd())
         Finally
