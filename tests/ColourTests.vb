@@ -40,8 +40,7 @@ Public Class ColourTests
 
     <Fact>
     Public Sub TheTransitionTimesChosenInTheListsAreWrittenQuoted()
-        Dim folder = Path.Combine(Path.GetTempPath(), "vgui-out-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
+        Dim folder = NewOutputFolder()
         Dim window = NewWindow(folder)
         Try
             Assert.Equal("0.3", window.ComboBox1.SelectedItem)

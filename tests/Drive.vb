@@ -10,24 +10,29 @@ Imports System.Reflection
 ''' </summary>
 Public Module Drive
 
-    ''' <summary>Makes a new working folder (C:/Windows, the Steam file, the launcher stand-in
-    ''' under both of its names), makes it current and returns it.</summary>
+    ''' <summary>Makes a new working folder laid out by stubs/prepare.sh, makes it current and
+    ''' returns it. A shell lays it out, since MONO_IOMAP would map the backslashed names that it
+    ''' makes in this process.</summary>
     Public Function FreshFolder() As String
         Dim dir = Path.Combine(Path.GetTempPath(), "vgui-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
-        ' Under MONO_IOMAP, File.Exists and Shell's check take a backslashed path as one literal
-        ' name while reading and writing map it to folders; a shell makes both spellings, which
-        ' MONO_IOMAP would map in this process: the stand-in and the Steam file under both, and
-        ' the log's literal name as a link to the log.
-        Dim launcher = Path.GetFullPath(Path.Combine(AppContext.BaseDirectory, "../../../../stubs/prepare.sh"))
-        Process.Start(New ProcessStartInfo("sh", """" & launcher & """") With {.WorkingDirectory = dir, .UseShellExecute = False}).WaitForExit()
+        Dim prepare = Path.GetFullPath(Path.Combine(AppContext.BaseDirectory, "../../../../stubs/prepare.sh"))
+        Process.Start(New ProcessStartInfo("sh", """" & prepare & """") With {.WorkingDirectory = dir, .UseShellExecute = False}).WaitForExit()
         Environment.CurrentDirectory = dir
         Return dir
+    End Function
+
+    ''' <summary>An empty folder for the program to write into.</summary>
+    Public Function NewOutputFolder() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "vgui-out-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Return folder
     End Function
 
     ''' <summary>A Form1 shown in a fresh working folder, with the log naming outputFolder when it
     ''' is given.</summary>
     Public Function NewWindow(Optional outputFolder As String = Nothing) As VGUI_Generator.Form1
+        Answers.Clear()
         FreshFolder()
         If outputFolder IsNot Nothing Then File.WriteAllText("C:/Windows/VG_Log.log", outputFolder & vbLf)
         Dim window As New VGUI_Generator.Form1()
@@ -38,10 +43,9 @@ Public Module Drive
 
     ''' <summary>Calls a control's protected On… method, as the control does when it gets the
     ''' event.</summary>
-    Public Sub Raise(target As Control, method As String, Optional args As EventArgs = Nothing)
-        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing,
-                                   {If(args, EventArgs.Empty).GetType()}, Nothing) _
-              .Invoke(target, {If(args, EventArgs.Empty)})
+    Public Sub Raise(target As Control, method As String)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {GetType(EventArgs)}, Nothing) _
+              .Invoke(target, {EventArgs.Empty})
     End Sub
 
     Public Sub Click(target As Control)

@@ -76,8 +76,7 @@ Public Class FontTests
 
     <Fact>
     Public Sub TheGeneratedSchemeCarriesTheChosenFonts()
-        Dim folder = Path.Combine(Path.GetTempPath(), "vgui-out-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
+        Dim folder = NewOutputFolder()
         Dim window = NewWindow(folder)
         Try
             PickFont(window.FontDialog1, Chosen)

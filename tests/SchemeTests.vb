@@ -2,12 +2,6 @@ Imports System.IO
 
 Public Class SchemeTests
 
-    Private Shared Function NewOutputFolder() As String
-        Dim folder = Path.Combine(Path.GetTempPath(), "vgui-out-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        Return folder
-    End Function
-
     <Fact>
     Public Sub GenerateWithNoLogAndModifyPathChooseTheFolderThatTheLogKeeps()
         Dim window = NewWindow()
