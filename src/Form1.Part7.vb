@@ -519,7 +519,7 @@ Partial Public Class Form1
         '
         'tbfont5
         '
-        Me.tbfont5.Location = New System.Drawing.Point(346, 480)
+        Me.tbfont5.Location = New System.Drawing.Point(366, 480)
         Me.tbfont5.Name = "tbfont5"
         Me.tbfont5.Size = New System.Drawing.Size(80, 40)
         Me.tbfont5.TabIndex = 4
@@ -529,7 +529,7 @@ Partial Public Class Form1
         'tbfont4
         '
         Me.tbfont4.AutoSize = True
-        Me.tbfont4.Location = New System.Drawing.Point(131, 510)
+        Me.tbfont4.Location = New System.Drawing.Point(466, 484)
         Me.tbfont4.Name = "tbfont4"
         Me.tbfont4.Size = New System.Drawing.Size(70, 16)
         Me.tbfont4.TabIndex = 3
@@ -577,7 +577,7 @@ Partial Public Class Form1
         Me.GroupBox24.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox24.Location = New System.Drawing.Point(16, 245)
         Me.GroupBox24.Name = "GroupBox24"
-        Me.GroupBox24.Size = New System.Drawing.Size(450, 210)
+        Me.GroupBox24.Size = New System.Drawing.Size(720, 210)
         Me.GroupBox24.TabIndex = 1
         Me.GroupBox24.TabStop = False
         Me.GroupBox24.Text = "Net_Graph"
@@ -627,7 +627,7 @@ Partial Public Class Form1
         '
         'tb3font5
         '
-        Me.tb3font5.Location = New System.Drawing.Point(360, 21)
+        Me.tb3font5.Location = New System.Drawing.Point(350, 21)
         Me.tb3font5.Name = "tb3font5"
         Me.tb3font5.Size = New System.Drawing.Size(80, 40)
         Me.tb3font5.TabIndex = 4
@@ -647,7 +647,7 @@ Partial Public Class Form1
         '
         Me.tb3font4.AutoSize = True
         Me.tb3font4.Font = New System.Drawing.Font("Lucida Console", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tb3font4.Location = New System.Drawing.Point(115, 50)
+        Me.tb3font4.Location = New System.Drawing.Point(450, 25)
         Me.tb3font4.Name = "tb3font4"
         Me.tb3font4.Size = New System.Drawing.Size(90, 16)
         Me.tb3font4.TabIndex = 3
@@ -677,7 +677,7 @@ Partial Public Class Form1
         Me.GroupBox23.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox23.Location = New System.Drawing.Point(16, 17)
         Me.GroupBox23.Name = "GroupBox23"
-        Me.GroupBox23.Size = New System.Drawing.Size(450, 210)
+        Me.GroupBox23.Size = New System.Drawing.Size(720, 210)
         Me.GroupBox23.TabIndex = 0
         Me.GroupBox23.TabStop = False
         Me.GroupBox23.Text = "Texte boutons menu (Recherche Serveur, etc)"
@@ -727,7 +727,7 @@ Partial Public Class Form1
         '
         'tb2font5
         '
-        Me.tb2font5.Location = New System.Drawing.Point(360, 21)
+        Me.tb2font5.Location = New System.Drawing.Point(350, 21)
         Me.tb2font5.Name = "tb2font5"
         Me.tb2font5.Size = New System.Drawing.Size(80, 40)
         Me.tb2font5.TabIndex = 4
@@ -747,7 +747,7 @@ Partial Public Class Form1
         '
         Me.tb2font4.AutoSize = True
         Me.tb2font4.Font = New System.Drawing.Font("Verdana", 16.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tb2font4.Location = New System.Drawing.Point(115, 50)
+        Me.tb2font4.Location = New System.Drawing.Point(450, 25)
         Me.tb2font4.Name = "tb2font4"
         Me.tb2font4.Size = New System.Drawing.Size(90, 16)
         Me.tb2font4.TabIndex = 3
