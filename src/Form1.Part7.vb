@@ -986,7 +986,7 @@ Partial Public Class Form1
         Me.texte12.Cursor = System.Windows.Forms.Cursors.Hand
         Me.texte12.Font = New System.Drawing.Font("Verdana", 16.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.texte12.ForeColor = System.Drawing.Color.White
-        Me.texte12.Location = New System.Drawing.Point(20, 100)
+        Me.texte12.Location = New System.Drawing.Point(20, 120)
         Me.texte12.Name = "texte12"
         Me.texte12.Size = New System.Drawing.Size(226, 16)
         Me.texte12.TabIndex = 30
@@ -999,7 +999,7 @@ Partial Public Class Form1
         Me.texte16.Cursor = System.Windows.Forms.Cursors.Hand
         Me.texte16.Font = New System.Drawing.Font("Verdana", 16.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.texte16.ForeColor = System.Drawing.Color.White
-        Me.texte16.Location = New System.Drawing.Point(20, 60)
+        Me.texte16.Location = New System.Drawing.Point(20, 40)
         Me.texte16.Name = "texte16"
         Me.texte16.Size = New System.Drawing.Size(251, 16)
         Me.texte16.TabIndex = 29
