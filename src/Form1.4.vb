@@ -56,6 +56,7 @@ Partial Public Class Form1
             ' interval it ticks about fifty times a second.
             Me.ProgressBar1.Value = 0
             Timer1.Interval = 20
+            RemoveHandler Timer1.Tick, AddressOf Me.IncreaseProgressBar
             AddHandler Timer1.Tick, AddressOf Me.IncreaseProgressBar
             Timer1.Start()
 

@@ -120,6 +120,7 @@ Partial Public Class Form1
             If vglb.Text = "V" Then
                 Timer2.Stop()
                 Timer3.Interval = 150
+                RemoveHandler Timer3.Tick, AddressOf Increasevglb2
                 AddHandler Timer3.Tick, AddressOf Increasevglb2
                 Timer3.Start()
             End If
@@ -130,6 +131,7 @@ Partial Public Class Form1
             If vglb.Text = "V" Then
                 Timer2.Stop()
                 Timer3.Interval = 150
+                RemoveHandler Timer3.Tick, AddressOf Increasevglb2
                 AddHandler Timer3.Tick, AddressOf Increasevglb2
                 Timer3.Start()
             End If
@@ -139,6 +141,7 @@ Partial Public Class Form1
             If vglb.Text = "VGU" Then
                 Timer2.Stop()
                 Timer3.Interval = 150
+                RemoveHandler Timer3.Tick, AddressOf Increasevglb2
                 AddHandler Timer3.Tick, AddressOf Increasevglb2
                 Timer3.Start()
             End If
@@ -148,6 +151,7 @@ Partial Public Class Form1
             If vglb.Text = "VGUI G" Then
                 Timer2.Stop()
                 Timer3.Interval = 150
+                RemoveHandler Timer3.Tick, AddressOf Increasevglb2
                 AddHandler Timer3.Tick, AddressOf Increasevglb2
                 Timer3.Start()
             End If
@@ -157,6 +161,7 @@ Partial Public Class Form1
             If vglb.Text = "VGUI Gen" Then
                 Timer2.Stop()
                 Timer3.Interval = 150
+                RemoveHandler Timer3.Tick, AddressOf Increasevglb2
                 AddHandler Timer3.Tick, AddressOf Increasevglb2
                 Timer3.Start()
             End If
@@ -166,6 +171,7 @@ Partial Public Class Form1
             If vglb.Text = "VGUI Gener" Then
                 Timer2.Stop()
                 Timer3.Interval = 150
+                RemoveHandler Timer3.Tick, AddressOf Increasevglb2
                 AddHandler Timer3.Tick, AddressOf Increasevglb2
                 Timer3.Start()
             End If
@@ -175,6 +181,7 @@ Partial Public Class Form1
             If vglb.Text = "VGUI Generat" Then
                 Timer2.Stop()
                 Timer3.Interval = 150
+                RemoveHandler Timer3.Tick, AddressOf Increasevglb2
                 AddHandler Timer3.Tick, AddressOf Increasevglb2
                 Timer3.Start()
             End If
@@ -185,6 +192,7 @@ Partial Public Class Form1
                 Timer2.Stop()
                 ' 500 ms instead of 150 holds the full title on screen before it is cleared.
                 Timer3.Interval = 500
+                RemoveHandler Timer3.Tick, AddressOf Increasevglb2
                 AddHandler Timer3.Tick, AddressOf Increasevglb2
                 Timer3.Start()
             End If
@@ -201,6 +209,7 @@ Partial Public Class Form1
             If vglb.Text = "VG" Then
                 Timer3.Stop()
                 Timer2.Interval = 150
+                RemoveHandler Timer2.Tick, AddressOf Increasevglb
                 AddHandler Timer2.Tick, AddressOf Increasevglb
                 Timer2.Start()
             End If
@@ -210,6 +219,7 @@ Partial Public Class Form1
             If vglb.Text = "VGUI" Then
                 Timer3.Stop()
                 Timer2.Interval = 150
+                RemoveHandler Timer2.Tick, AddressOf Increasevglb
                 AddHandler Timer2.Tick, AddressOf Increasevglb
                 Timer2.Start()
             End If
@@ -219,6 +229,7 @@ Partial Public Class Form1
             If vglb.Text = "VGUI Ge" Then
                 Timer3.Stop()
                 Timer2.Interval = 150
+                RemoveHandler Timer2.Tick, AddressOf Increasevglb
                 AddHandler Timer2.Tick, AddressOf Increasevglb
                 Timer2.Start()
             End If
@@ -228,6 +239,7 @@ Partial Public Class Form1
             If vglb.Text = "VGUI Gene" Then
                 Timer3.Stop()
                 Timer2.Interval = 150
+                RemoveHandler Timer2.Tick, AddressOf Increasevglb
                 AddHandler Timer2.Tick, AddressOf Increasevglb
                 Timer2.Start()
             End If
@@ -237,6 +249,7 @@ Partial Public Class Form1
             If vglb.Text = "VGUI Genera" Then
                 Timer3.Stop()
                 Timer2.Interval = 150
+                RemoveHandler Timer2.Tick, AddressOf Increasevglb
                 AddHandler Timer2.Tick, AddressOf Increasevglb
                 Timer2.Start()
             End If
@@ -246,6 +259,7 @@ Partial Public Class Form1
             If vglb.Text = "VGUI Generato" Then
                 Timer3.Stop()
                 Timer2.Interval = 150
+                RemoveHandler Timer2.Tick, AddressOf Increasevglb
                 AddHandler Timer2.Tick, AddressOf Increasevglb
                 Timer2.Start()
             End If
@@ -258,6 +272,7 @@ Partial Public Class Form1
                 Timer3.Stop()
                 ' 400 ms keeps the blank title visible briefly before the next cycle.
                 Timer2.Interval = 400
+                RemoveHandler Timer2.Tick, AddressOf Increasevglb
                 AddHandler Timer2.Tick, AddressOf Increasevglb
                 Timer2.Start()
             End If

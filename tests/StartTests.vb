@@ -18,6 +18,10 @@ Public Class StartTests
             Dim splash = Function() Application.OpenForms.OfType(Of VGUI_Generator.Welcome)().FirstOrDefault()
             WaitFor(Function() splash() IsNot Nothing AndAlso splash().Visible, 4)
             WaitFor(Function() Not splash().Visible, 3)
+            ' Each step of the title hands over to the other timer, which keeps one handler.
+            Dim tickHandlers = Function(timer As Timer) CType(GetType(Timer).GetField("Tick", Hidden).GetValue(timer), EventHandler).GetInvocationList().Length
+            Assert.Equal(1, tickHandlers(window.Timer2))
+            Assert.Equal(1, tickHandlers(window.Timer3))
         Finally
             window.Dispose()
         End Try
