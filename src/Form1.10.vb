@@ -131,7 +131,7 @@ Partial Public Class Form1
 
     Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox50.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox50.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox50.BackColor = ColorDialog1.Color
         ' The window previews take the dialog colour directly, without the track bar alpha. Moving
@@ -164,7 +164,7 @@ Partial Public Class Form1
 
     Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox51.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox51.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox51.BackColor = ColorDialog1.Color
         ' Like the previews under Button50, this window preview takes the dialog colour without
@@ -196,7 +196,7 @@ Partial Public Class Form1
 
     Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox52.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox52.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox52.BackColor = ColorDialog1.Color
         ' This colour applies to the unchecked state. Only radio buttons that are unchecked at the
@@ -230,7 +230,7 @@ Partial Public Class Form1
 
     Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button53.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox53.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox53.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox53.BackColor = ColorDialog1.Color
         ' This is the checked-state counterpart of Button52. Only the radio button checked at the

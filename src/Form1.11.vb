@@ -90,7 +90,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox58.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox58.BackColor)
         Me.ColorDialog1.ShowDialog()
         PictureBox58.BackColor = ColorDialog1.Color
 
@@ -134,7 +134,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox59.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox59.BackColor)
         Me.ColorDialog1.ShowDialog()
         PictureBox59.BackColor = ColorDialog1.Color
 
@@ -176,7 +176,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox60.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox60.BackColor)
         Me.ColorDialog1.ShowDialog()
         PictureBox60.BackColor = ColorDialog1.Color
 
@@ -217,7 +217,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox61.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox61.BackColor)
         Me.ColorDialog1.ShowDialog()
         PictureBox61.BackColor = ColorDialog1.Color
 
@@ -259,7 +259,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox62.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox62.BackColor)
         Me.ColorDialog1.ShowDialog()
         PictureBox62.BackColor = ColorDialog1.Color
 
@@ -379,7 +379,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button65.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox65.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox65.BackColor)
         Me.ColorDialog1.ShowDialog()
         PictureBox65.BackColor = ColorDialog1.Color
 

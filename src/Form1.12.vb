@@ -8,9 +8,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click
         ColorDialog1.FullOpen = True
-        ' The dialog starts at the preview's current colour, so reopening it keeps the last choice
-        ' selected.
-        ColorDialog1.Color = PictureBox66.BackColor
+        ' The dialog starts at the preview's current colour at full opacity, so reopening it keeps
+        ' the last choice selected and a cancel hands back no alpha.
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox66.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox66.BackColor = ColorDialog1.Color
         ' The sample text gets the plain dialog colour, without the trackbar alpha.
@@ -232,7 +232,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button71.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox71.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox71.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox71.BackColor = ColorDialog1.Color
         ' Element 71 also colours the foreground of two sample labels. The other elements only

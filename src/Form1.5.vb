@@ -147,7 +147,7 @@ Partial Public Class Form1
     'partie des couleurs du bouton 2
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox4.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox4.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox4.BackColor = ColorDialog1.Color
         ' bouton2's text previews the picked colour as the dialog returns it, without TrackBar4's
@@ -181,7 +181,7 @@ Partial Public Class Form1
     'par couleur de fond d'écran
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox5.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox5.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox5.BackColor = ColorDialog1.Color
         ' fenetre3 and bouton2 preview the picked colour without TrackBar5's alpha. Only

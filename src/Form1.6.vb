@@ -6,11 +6,12 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The ShowDialog result is not checked. The dialog is first loaded with the current swatch
-    ''' colour, so a cancelled dialog hands that same colour back and the swatch keeps its RGB.
+    ''' colour at full opacity, so a cancelled dialog hands that same colour back, the swatch keeps
+    ''' its RGB and the preview stays opaque.
     ''' </summary>
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox11.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox11.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox11.BackColor = ColorDialog1.Color
         ' This only runs while boutoncocher1 is unchecked. Button12 does the same only while it is
@@ -72,7 +73,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox12.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox12.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox12.BackColor = ColorDialog1.Color
         ' This is the checked-state counterpart of Button11. Only the state that is current when
@@ -108,7 +109,7 @@ Partial Public Class Form1
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox13.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox13.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox13.BackColor = ColorDialog1.Color
         ' boutoncocher1 takes the dialog colour before the slider alpha is applied.
@@ -237,7 +238,7 @@ Partial Public Class Form1
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox17.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox17.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox17.BackColor = ColorDialog1.Color
         ' texte24 gets the dialog colour directly. TrackBar17_Scroll only updates PictureBox17, so
@@ -302,7 +303,7 @@ Partial Public Class Form1
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox19.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox19.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox19.BackColor = ColorDialog1.Color
         ' Button17 sets the ForeColor of the same texte24 control and this sets its BackColor, so

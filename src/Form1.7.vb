@@ -40,7 +40,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox21.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox21.BackColor)
         ' The dialog result is ignored. On Cancel, Color keeps the value set above, so the box and
         ' previews are reassigned the colour the box already had.
         ColorDialog1.ShowDialog()
@@ -93,7 +93,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox22.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox22.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox22.BackColor = ColorDialog1.Color
         fenetre1.BackColor = ColorDialog1.Color
@@ -132,7 +132,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox23.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox23.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox23.BackColor = ColorDialog1.Color
         texte19.ForeColor = ColorDialog1.Color
@@ -167,7 +167,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox24.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox24.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox24.BackColor = ColorDialog1.Color
         texte19.BackColor = ColorDialog1.Color
@@ -202,7 +202,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox25.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox25.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox25.BackColor = ColorDialog1.Color
         texte26.ForeColor = ColorDialog1.Color
@@ -237,7 +237,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox26.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox26.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox26.BackColor = ColorDialog1.Color
         texte26.BackColor = ColorDialog1.Color
@@ -272,7 +272,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox27.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox27.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox27.BackColor = ColorDialog1.Color
         fenetre21.BackColor = ColorDialog1.Color
@@ -307,7 +307,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox28.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox28.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox28.BackColor = ColorDialog1.Color
         fenetre23.BackColor = ColorDialog1.Color

@@ -305,7 +305,7 @@ Partial Public Class Form1
 
     Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox31.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox31.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox31.BackColor = ColorDialog1.Color
         ' texte2 receives the opaque dialog colour, so the text preview does not show the
@@ -339,7 +339,7 @@ Partial Public Class Form1
 
     Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox32.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox32.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox32.BackColor = ColorDialog1.Color
         ' texte2's background also gets the opaque colour, without the TrackBar32 alpha.
@@ -372,7 +372,7 @@ Partial Public Class Form1
 
     Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox33.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox33.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox33.BackColor = ColorDialog1.Color
         ' texte1's text colour is set from the opaque dialog colour, without the TrackBar33 alpha.
@@ -405,7 +405,7 @@ Partial Public Class Form1
 
     Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox34.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox34.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox34.BackColor = ColorDialog1.Color
         ' texte1's background likewise ignores the TrackBar34 alpha.

@@ -52,7 +52,7 @@ Partial Public Class Form1
 
     Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox38.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox38.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox38.BackColor = ColorDialog1.Color
         ' The preview text gets the dialog colour at full opacity. TrackBar38 changes only the
@@ -145,7 +145,7 @@ Partial Public Class Form1
 
     Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox41.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox41.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox41.BackColor = ColorDialog1.Color
         ' texte13's background gets the opaque dialog colour. TrackBar41 does not touch it.
@@ -175,7 +175,7 @@ Partial Public Class Form1
 
     Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox42.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox42.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox42.BackColor = ColorDialog1.Color
         ' Element 42 colours texte20's text; element 43 colours its background.
@@ -205,7 +205,7 @@ Partial Public Class Form1
 
     Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox43.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox43.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox43.BackColor = ColorDialog1.Color
         texte20.BackColor = ColorDialog1.Color
@@ -235,7 +235,7 @@ Partial Public Class Form1
 
     Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox44.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox44.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox44.BackColor = ColorDialog1.Color
         ' One pick colours the text of both texte11 and texte8.
@@ -266,7 +266,7 @@ Partial Public Class Form1
 
     Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
         ColorDialog1.FullOpen = True
-        ColorDialog1.Color = PictureBox45.BackColor
+        ColorDialog1.Color = Color.FromArgb(255, PictureBox45.BackColor)
         ColorDialog1.ShowDialog()
         PictureBox45.BackColor = ColorDialog1.Color
         texte11.BackColor = ColorDialog1.Color

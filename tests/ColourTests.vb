@@ -24,6 +24,21 @@ Public Class ColourTests
     End Sub
 
     <Fact>
+    Public Sub ACancelledColourDialogKeepsTheSwatchAlphaAndThePreviewOpaque()
+        Dim window = NewWindow()
+        Try
+            Slide(window.TrackBar41, 100)
+            Dim swatch = window.PictureBox41.BackColor
+            OnNextDialog(Sub(f) ButtonOf(f, "Cancel").PerformClick())
+            Click(window.Button41)
+            Assert.Equal(swatch, window.PictureBox41.BackColor)
+            Assert.Equal(Color.FromArgb(255, swatch).ToArgb(), window.texte13.BackColor.ToArgb())
+        Finally
+            window.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AnOpacitySliderSetsTheAlphaBoxTheBandLabelAndTheSwatchAlpha()
         Dim window = NewWindow()
         Try
