@@ -94,13 +94,13 @@ Partial Public Class Form1
 
     Private Sub tb2font7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb2font7.TextChanged
         If Not IsNumeric(tb2font7.Text) Then
-            ' Clearing re-enters this handler with an empty string, and the empty check below then
-            ' skips the font change.
+            ' Clearing re-enters this handler with an empty string, and the check below then skips
+            ' the font change, as it does for a size of 0 or less, which New Font refuses.
             tb2font7.Clear()
         End If
-        If tb2font7.Text = "" Then
+        If Val(tb2font7.Text) <= 0 Then
         Else
-            texte16.Font = New Font(texte16.Font.Name, tb2font4.Font.Size, FontStyle.Bold)
+            texte16.Font = New Font(texte16.Font.Name, CSng(tb2font7.Text), FontStyle.Bold)
 
         End If
     End Sub

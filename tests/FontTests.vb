@@ -19,6 +19,10 @@ Public Class FontTests
             Assert.Equal("22", window.tb2font7.Text)
             Assert.Equal(22, window.texte16.Font.Size)
             Assert.True(window.tb2font4.Font.Bold)
+            window.tb2font7.Text = "18"
+            Assert.Equal(18, window.texte16.Font.Size)
+            window.tb2font7.Text = "0"
+            Assert.Equal(18, window.texte16.Font.Size)
 
             Click(window.tb2font5)
             Assert.Equal("Verdana", window.tb2font3.Text)
