@@ -21,8 +21,8 @@ Partial Public Class Form1
 
         ' Fonction pour le fichier log
 
-        If System.IO.File.Exists("C:\Windows\VG_Log.log") = True Then
-            Dim fich As New System.IO.StreamReader("C:\Windows\VG_Log.log")
+        If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\VG_Log.log") = True Then
+            Dim fich As New System.IO.StreamReader(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\VG_Log.log")
             ' If the log is empty, ReadLine returns Nothing. The & operator treats that as an
             ' empty string, so the label shows only the prefix.
             Me.fichier.Text = "Dossier :   " & fich.ReadLine()
@@ -43,10 +43,10 @@ Partial Public Class Form1
 
         ' Fonction pour le fichier log
 
-        If System.IO.File.Exists("C:\Windows\VG_Log.log") = True Then
+        If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\VG_Log.log") = True Then
 
 
-            Dim fich1 As New System.IO.StreamReader("C:\Windows\VG_Log.log")
+            Dim fich1 As New System.IO.StreamReader(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\VG_Log.log")
             ' Only the first line of the log is read, and that line is taken as the output folder
             ' path.
             compte.Text = fich1.ReadLine()
@@ -299,9 +299,9 @@ Partial Public Class Form1
                 MessageBox.Show("  Vous devez choisir un dossier !")
                 Exit Sub
             Else
-                ' The log lives under C:\Windows, which normally needs administrator rights to
-                ' write. Without them the constructor throws and the folder is not remembered.
-                Dim fichier As New System.IO.StreamWriter("C:\Windows\VG_Log.log")
+                ' The log lives in the user's application data folder, which needs no administrator
+                ' rights to write.
+                Dim fichier As New System.IO.StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\VG_Log.log")
                 fichier.WriteLine(compte.Text)
                 fichier.Flush()
                 fichier.Close()

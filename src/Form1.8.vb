@@ -79,7 +79,7 @@ Partial Public Class Form1
         Dim writerOUT As System.IO.StreamWriter
         ' StreamWriter with a bare path overwrites the file, so it only ever holds the last
         ' selected path.
-        writerOUT = New System.IO.StreamWriter("C:\Windows\VG_Log.log")
+        writerOUT = New System.IO.StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\VG_Log.log")
         writerOUT.WriteLine(FolderBrowserDialog1.SelectedPath)
         writerOUT.Flush()
         writerOUT.Close()

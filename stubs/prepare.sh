@@ -1,13 +1,12 @@
 #!/bin/sh
 # Lays out, in the current folder, what the program's Windows paths name when it runs under
-# MONO_IOMAP=all: reading and writing map "C:\Windows\VG_Log.log" to C:/Windows/VG_Log.log,
-# while File.Exists and Shell's check look for the literal backslashed name. So each path is
-# here under both spellings: the log's folder name links to its literal name, so the log
-# exists under both once the program writes it; the Steam file and the launcher stand-in
-# (for the programs under C:\Program Files) are copied under both.
+# MONO_IOMAP=all: reading and writing map "C:\Program Files\Steam\Steam.exe" to
+# C:/Program Files/Steam/Steam.exe, while File.Exists and Shell's check look for the literal
+# backslashed name. So the Steam file and the launcher stand-in (for the programs under
+# C:\Program Files) are copied under both spellings. It also makes the user's application data
+# folder, where the program keeps its log, which Windows always has.
 here=$(cd "$(dirname "$0")" && pwd)
-mkdir -p C:/Windows "C:/Program Files/Steam"
-[ -L C:/Windows/VG_Log.log ] || ln -sf '../../C:\Windows\VG_Log.log' C:/Windows/VG_Log.log
+mkdir -p "C:/Program Files/Steam" "${XDG_CONFIG_HOME:-$HOME/.config}"
 touch "C:/Program Files/Steam/Steam.exe" 'C:\Program Files\Steam\Steam.exe'
 for name in C:/Program 'C:\Program'; do
     cp "$here/launcher.sh" "$name"

@@ -16,10 +16,17 @@ Public Module Drive
     Public Function FreshFolder() As String
         Dim dir = Path.Combine(Path.GetTempPath(), "vgui-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
+        ' Mono takes the user's application data folder, where the log is kept, from this variable.
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(dir, "config"))
         Dim prepare = Path.GetFullPath(Path.Combine(AppContext.BaseDirectory, "../../../../stubs/prepare.sh"))
         Process.Start(New ProcessStartInfo("sh", """" & prepare & """") With {.WorkingDirectory = dir, .UseShellExecute = False}).WaitForExit()
         Environment.CurrentDirectory = dir
         Return dir
+    End Function
+
+    ''' <summary>The log that keeps the output folder, in the user's application data folder.</summary>
+    Public Function LogFile() As String
+        Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "VG_Log.log")
     End Function
 
     ''' <summary>An empty folder for the program to write into.</summary>
@@ -34,7 +41,7 @@ Public Module Drive
     Public Function NewWindow(Optional outputFolder As String = Nothing) As VGUI_Generator.Form1
         Answers.Clear()
         FreshFolder()
-        If outputFolder IsNot Nothing Then File.WriteAllText("C:/Windows/VG_Log.log", outputFolder & vbLf)
+        If outputFolder IsNot Nothing Then File.WriteAllText(LogFile(), outputFolder & vbLf)
         Dim window As New VGUI_Generator.Form1()
         window.Show()
         Application.DoEvents()

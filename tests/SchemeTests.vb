@@ -11,14 +11,14 @@ Public Class SchemeTests
             Dim message = ReadMessage()
             Click(window.save)
             Assert.Equal(" Vous pouvez Generer votre VGUI", message())
-            Assert.Equal(folder, File.ReadAllLines("C:/Windows/VG_Log.log")(0))
+            Assert.Equal(folder, File.ReadAllLines(LogFile())(0))
             Assert.Equal("Dossier :   " & folder, window.fichier.Text)
             Assert.False(File.Exists(Path.Combine(folder, "SourceScheme.res")))
 
             Dim other = NewOutputFolder()
             PickFolder(window.FolderBrowserDialog1, other)
             Click(window.modifpath)
-            Assert.Equal(other, File.ReadAllLines("C:/Windows/VG_Log.log")(0))
+            Assert.Equal(other, File.ReadAllLines(LogFile())(0))
             Assert.Equal("Dossier :   " & other, window.fichier.Text)
         Finally
             window.Dispose()
@@ -33,7 +33,7 @@ Public Class SchemeTests
             Dim message = ReadMessage()
             Click(window.save)
             Assert.Equal("  Vous devez choisir un dossier !", message())
-            Assert.False(File.Exists("C:\Windows\VG_Log.log"))
+            Assert.False(File.Exists(LogFile()))
         Finally
             window.Dispose()
         End Try
