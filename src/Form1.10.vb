@@ -295,9 +295,11 @@ Partial Public Class Form1
         ColorDialog1.Color = PictureBox55.BackColor
         ColorDialog1.ShowDialog()
         PictureBox55.BackColor = ColorDialog1.Color
-        ' The swatch keeps the dialog colour as returned here. Its alpha is applied only when
-        ' TrackBar55 is next moved.
         TextBox109.Text = Chr(34) & ColorDialog1.Color.R & " " & ColorDialog1.Color.G & " " & ColorDialog1.Color.B & " "
+        color_r.Text = PictureBox55.BackColor.R
+        color_g.Text = PictureBox55.BackColor.G
+        color_b.Text = PictureBox55.BackColor.B
+        PictureBox55.BackColor = Color.FromArgb(TrackBar55.Value, color_r.Text, color_g.Text, color_b.Text)
     End Sub
 
     Private Sub TrackBar55_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar55.Scroll
