@@ -26,6 +26,7 @@ Partial Public Class Form1
             ' If the log is empty, ReadLine returns Nothing. The & operator treats that as an
             ' empty string, so the label shows only the prefix.
             Me.fichier.Text = "Dossier :   " & fich.ReadLine()
+            fich.Close()
         Else : Me.fichier.Text = "Dossier :   "
         End If
 
