@@ -441,9 +441,16 @@ Partial Public Class Form1
         If OpenFileDialog1.FileName = "" Then
 
         Else
-            ' Image.FromFile throws if the file cannot be read as an image. Nothing in this
-            ' handler catches that exception.
-            TabPage6.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+            ' Image.FromFile throws OutOfMemoryException if the file cannot be read as an image;
+            ' the background then stays as it was. The image it replaces is disposed, which
+            ' releases its file.
+            Dim previousImage As Image = TabPage6.BackgroundImage
+            Try
+                TabPage6.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                If previousImage IsNot Nothing Then previousImage.Dispose()
+            Catch ex As OutOfMemoryException
+                MessageBox.Show(" Ce fichier n'est pas une image ")
+            End Try
         End If
 
     End Sub
