@@ -56,7 +56,7 @@ Partial Public Class Form1
         PictureBox66.BackColor = Color.FromArgb(TrackBar66.Value, color_r.Text, color_g.Text, color_b.Text)
     End Sub
 
-    Private Sub dranotro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles teamesp.Click
+    Private Sub teamesp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles teamesp.Click
         ' Firefox is used only when it sits at this fixed path. Otherwise Internet Explorer opens
         ' the same address.
         If File.Exists("C:\Program Files\Mozilla Firefox\firefox.exe") Then
@@ -67,9 +67,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same as dranotro_Click, for the second site.
+    ''' Same as teamesp_Click, for the second site.
     ''' </summary>
-    Private Sub seldazo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cssbase.Click
+    Private Sub cssbase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cssbase.Click
         If File.Exists("C:\Program Files\Mozilla Firefox\firefox.exe") Then
             Shell("C:\Program Files\Mozilla Firefox\firefox.exe http://www.forum.example/")
         Else

@@ -606,7 +606,7 @@ Partial Public Class Form1
     ''' Opens the partner website. Firefox is used if it exists at its fixed default path. Otherwise
     ''' the address goes to Internet Explorer at its fixed path, and that path is not checked first.
     ''' </summary>
-    Private Sub velveza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles freedesign.Click
+    Private Sub freedesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles freedesign.Click
 
         If IO.File.Exists("C:\Program Files\Mozilla Firefox\firefox.exe") = True Then
             Shell("C:\Program Files\Mozilla Firefox\firefox.exe http://www.studio-site.example/")
