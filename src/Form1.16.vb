@@ -369,9 +369,9 @@ Partial Public Class Form1
         tb2font7.Text = tb2font07.Value.ToString
         ' Passing FontStyle.Bold alone replaces any earlier style, so italic or underline on these
         ' controls is dropped at the first scroll.
-        texte16.Font = New Font(texte16.Font.Name, CInt(tb2font07.Value), FontStyle.Bold)
-        texte12.Font = New Font(texte12.Font.Name, CInt(tb2font07.Value), FontStyle.Bold)
-        tb2font4.Font = New Font(tb2font4.Font.Name, CInt(tb2font07.Value), FontStyle.Bold)
+        texte16.Font = New Font(texte16.Font.Name, tb2font07.Value, FontStyle.Bold)
+        texte12.Font = New Font(texte12.Font.Name, tb2font07.Value, FontStyle.Bold)
+        tb2font4.Font = New Font(tb2font4.Font.Name, tb2font07.Value, FontStyle.Bold)
     End Sub
 
     ''' <summary>
@@ -380,7 +380,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub tb3font07_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb3font07.Scroll
         tb3font7.Text = tb3font07.Value.ToString
-        tb3font4.Font = New Font(tb3font4.Font.Name, CInt(tb3font07.Value), FontStyle.Bold)
+        tb3font4.Font = New Font(tb3font4.Font.Name, tb3font07.Value, FontStyle.Bold)
     End Sub
 
 End Class
