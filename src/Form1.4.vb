@@ -33,7 +33,7 @@ Partial Public Class Form1
     End Sub
 
 
-#Region " A Propos "
+#Region " Generer VGUI "
 
     ''' <summary>
     ''' The same button has two roles. If no log file exists, it asks for the output folder and
