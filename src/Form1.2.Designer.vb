@@ -5,7 +5,7 @@ Partial Class Form1
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeBoutonAndTexteTabs()
         '
         'TextBox57
         '

@@ -3,7 +3,7 @@ Partial Public Class Form1
 
 #Region " Code généré par le Concepteur Windows Form "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeGeneratorAndFenetreTabs()
 
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.TabPage6.Controls.Add(Me.TextBox155)

@@ -5,7 +5,7 @@ Partial Class Form1
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeTexteAndComposantTabs()
         '
         'TextBox126
         '

@@ -5,7 +5,7 @@ Partial Public Class Form1
 #Region " Code généré par le Concepteur Windows Form "
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializeApercuAideAndForm()
 
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         '

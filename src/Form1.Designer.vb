@@ -1025,13 +1025,13 @@ Partial Class Form1
         Me.TabPage6.Controls.Add(Me.TextBox158)
         Me.TabPage6.Controls.Add(Me.TextBox157)
         Me.TabPage6.Controls.Add(Me.TextBox156)
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
-        Me.InitializeComponentPart8()
+        Me.InitializeGeneratorAndFenetreTabs()
+        Me.InitializeFenetreAndBoutonTabs()
+        Me.InitializeBoutonAndTexteTabs()
+        Me.InitializeTexteAndComposantTabs()
+        Me.InitializeComposantAndAutresTabs()
+        Me.InitializeAutresPoliceAndApercuTabs()
+        Me.InitializeApercuAideAndForm()
     End Sub
 
 

@@ -3,7 +3,7 @@ Partial Public Class Form1
 
 #Region " Code généré par le Concepteur Windows Form "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart7()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeAutresPoliceAndApercuTabs()
         Me.PictureBox59.TabStop = False
         '
         'Label59
