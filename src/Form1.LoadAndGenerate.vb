@@ -47,11 +47,11 @@ Partial Public Class Form1
         If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\VG_Log.log") = True Then
 
 
-            Dim fich1 As New System.IO.StreamReader(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\VG_Log.log")
+            Dim fich As New System.IO.StreamReader(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\VG_Log.log")
             ' Only the first line of the log is read, and that line is taken as the output folder
             ' path.
-            compte.Text = fich1.ReadLine()
-            fich1.Close()
+            compte.Text = fich.ReadLine()
+            fich.Close()
 
             ' The bar is reset before Timer1 starts, so each save animates from zero. With a 20 ms
             ' interval it ticks about fifty times a second.
