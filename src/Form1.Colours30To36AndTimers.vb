@@ -284,20 +284,20 @@ Partial Public Class Form1
     ''' Shows the welcome splash once and hands over to Timer5 to hide it. If the splash is already
     ''' visible, nothing changes and Timer4 keeps running.
     ''' </summary>
-    Public Sub Increasewelcome(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ShowWelcome(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Welcome.Visible = False Then
             Welcome.Visible = True
             If Welcome.Visible = True Then
                 Timer4.Stop()
                 ' Timer5 interval in milliseconds, so the splash stays up for about one second.
                 Timer5.Interval = 1000
-                AddHandler Timer5.Tick, AddressOf Increasewelcome2
+                AddHandler Timer5.Tick, AddressOf HideWelcome
                 Timer5.Start()
             End If
         End If
     End Sub
 
-    Public Sub Increasewelcome2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub HideWelcome(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Stopping Timer5 makes the hide a one-shot.
         Welcome.Visible = False
         Timer5.Stop()

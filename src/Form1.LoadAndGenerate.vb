@@ -13,7 +13,7 @@ Partial Public Class Form1
         ' Intervals are in milliseconds: 2000 is two seconds here, and Timer2 at 1000 ticks every
         ' second.
         Timer4.Interval = 2000
-        AddHandler Timer4.Tick, AddressOf Me.Increasewelcome
+        AddHandler Timer4.Tick, AddressOf Me.ShowWelcome
         Timer4.Start()
         Timer2.Interval = 1000
         AddHandler Timer2.Tick, AddressOf Me.Increasevglb
