@@ -79,9 +79,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub tb3font_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb3font.Click
-        ' FontDialog1 is shared with tb2font_Click and is not seeded here. It opens on the last
-        ' font chosen there, and ShowEffects and AllowScriptChange stay False once that handler
-        ' has run.
+        ' FontDialog1 is shared with tb2font_Click, so ShowEffects and AllowScriptChange stay False
+        ' once that handler has run. It starts on a copy of tb3font4's font, which it disposes when
+        ' another font is picked, instead of the font that it gave the other labels.
+        FontDialog1.Font = tb3font4.Font
         FontDialog1.ShowDialog()
         tb3font3.Text = FontDialog1.Font.Name
         tb3font4.Font = FontDialog1.Font

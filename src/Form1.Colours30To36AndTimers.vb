@@ -58,8 +58,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub tbfont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbfont.Click
-        ' If the dialog is cancelled, its Font keeps its previous value, so that font is applied
-        ' again.
+        ' The dialog starts on a copy of tbfont4's font, which it disposes when another font is
+        ' picked, instead of the font that it gave the other labels. If it is cancelled, the font
+        ' that it shows is applied all the same.
+        FontDialog1.Font = tbfont4.Font
         FontDialog1.ShowDialog()
         tbfont3.Text = FontDialog1.Font.Name
         tbfont4.Font = FontDialog1.Font

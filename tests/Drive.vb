@@ -139,6 +139,16 @@ Public Module Drive
                      End Sub)
     End Sub
 
+    ''' <summary>Selects, in the font dialog that the next action opens, the family after the one
+    ''' it shows, in the dialog's own list, as a user's click does, and presses OK.</summary>
+    Public Sub PickNextFamily()
+        OnNextDialog(Sub(f)
+                         Dim families = f.Controls.OfType(Of ListBox)().OrderBy(Function(l) l.Left).First()
+                         families.SelectedIndex = (families.SelectedIndex + 1) Mod families.Items.Count
+                         ButtonOf(f, "OK").PerformClick()
+                     End Sub)
+    End Sub
+
     ''' <summary>Presses OK on the message box that the next action shows and returns a function
     ''' that gives its text once it has been shown.</summary>
     Public Function ReadMessage() As Func(Of String)

@@ -58,6 +58,22 @@ Public Class FontTests
     End Sub
 
     <Fact>
+    Public Sub FontsChosenInTheListWithEachFontButtonInTurnLeaveTheEarlierPreviewsPainting()
+        Dim window = NewWindow()
+        Try
+            For Each fontButton In {window.tb2font, window.tb3font, window.tbfont}
+                PickNextFamily()
+                Click(fontButton)
+            Next
+            For Each preview In {window.tb2font4, window.texte16, window.texte12, window.tb3font4}
+                preview.DrawToBitmap(New Bitmap(preview.Width, preview.Height), preview.ClientRectangle)
+            Next
+        Finally
+            window.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SizeAndWeightBoxesClearWhatIsNotANumberAndNetGraphSizeResetsAbove40()
         Dim window = NewWindow()
         Try
